@@ -167,8 +167,9 @@ Public Class functions
                 yard2 = yard1 + height * (add * 10)
             End If
 
-            ' No distance or a negative corrected value is shown as 0.
-            If yard = 0 Or yard2 < 0 Then
+            ' No putter value (no distance, or one outside the table) or a negative corrected value is
+            ' shown as 0, so the value of an earlier distance does not stay.
+            If yard1 = 0 Or yard2 < 0 Then
                 yard2 = 0
             End If
 
@@ -578,16 +579,17 @@ Public Class functions
         programm.butsize.Text = minsi
 
         ' Only exact 0 or 1 change the window; other values keep the designer setting.
-        If top = 0 Then
-            programm.TopMost = 0
-        ElseIf top = 1 Then
-            programm.TopMost = 1
-        End If
-
+        ' The taskbar setting first: under Mono its change makes the window anew and drops TopMost.
         If task = 0 Then
             programm.ShowInTaskbar = 0
         ElseIf task = 1 Then
             programm.ShowInTaskbar = 1
+        End If
+
+        If top = 0 Then
+            programm.TopMost = 0
+        ElseIf top = 1 Then
+            programm.TopMost = 1
         End If
 
         ' These heights must match the expanded heights tested in e_size.

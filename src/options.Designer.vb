@@ -75,7 +75,6 @@ Partial Class options
         '
         'tabdefault
         '
-        Me.tabdefault.Controls.Add(Me.groupeditsw)
         Me.tabdefault.Controls.Add(Me.groupgeneral)
         Me.tabdefault.Location = New System.Drawing.Point(4, 22)
         Me.tabdefault.Name = "tabdefault"
@@ -87,6 +86,7 @@ Partial Class options
         '
         'tabwedge
         '
+        Me.tabwedge.Controls.Add(Me.groupeditsw)
         Me.tabwedge.Location = New System.Drawing.Point(4, 22)
         Me.tabwedge.Name = "tabwedge"
         Me.tabwedge.Padding = New System.Windows.Forms.Padding(3)
@@ -102,7 +102,7 @@ Partial Class options
         Me.groupeditsw.Controls.Add(Me.lbladd)
         Me.groupeditsw.Controls.Add(Me.lblsubt)
         Me.groupeditsw.ForeColor = System.Drawing.SystemColors.Highlight
-        Me.groupeditsw.Location = New System.Drawing.Point(6, 82)
+        Me.groupeditsw.Location = New System.Drawing.Point(6, 6)
         Me.groupeditsw.Name = "groupeditsw"
         Me.groupeditsw.Size = New System.Drawing.Size(261, 61)
         Me.groupeditsw.TabIndex = 18
@@ -153,7 +153,6 @@ Partial Class options
         Me.groupgeneral.Controls.Add(Me.boxtask)
         Me.groupgeneral.Controls.Add(Me.boxupdate)
         Me.groupgeneral.Controls.Add(Me.boxwed)
-        Me.groupgeneral.Controls.Add(Me.butclose)
         Me.groupgeneral.ForeColor = System.Drawing.SystemColors.Highlight
         Me.groupgeneral.Location = New System.Drawing.Point(6, 6)
         Me.groupgeneral.Name = "groupgeneral"
@@ -229,9 +228,9 @@ Partial Class options
         'butclose
         '
         Me.butclose.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.butclose.Location = New System.Drawing.Point(9, 152)
+        Me.butclose.Location = New System.Drawing.Point(169, 298)
         Me.butclose.Name = "butclose"
-        Me.butclose.Size = New System.Drawing.Size(242, 26)
+        Me.butclose.Size = New System.Drawing.Size(128, 26)
         Me.butclose.TabIndex = 10
         Me.butclose.Text = "Schliessen"
         Me.butclose.UseVisualStyleBackColor = True
@@ -315,7 +314,8 @@ Partial Class options
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.AppWorkspace
-        Me.ClientSize = New System.Drawing.Size(304, 222)
+        Me.ClientSize = New System.Drawing.Size(304, 354)
+        Me.Controls.Add(Me.butclose)
         Me.Controls.Add(Me.groupedit)
         Me.Controls.Add(Me.grouphost)
         Me.Controls.Add(Me.groupputter)

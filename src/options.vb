@@ -20,17 +20,25 @@ Public Class options
 
     Private Sub butclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butclose.Click
 
+        ' Settings are written on every close, before the restart prompt: the restarted main
+        ' window reads them, and after Close this window's controls are gone.
+        w_setting()
+
         ' Only a language change asks for a restart.
         If Not lang = comlang.SelectedIndex Then
+            ' Mono does not close a disabled form, so the restart could not close the main window.
+            programm.Enabled = True
             s_restart()
             Me.Close()
         Else
             Me.Close()
         End If
 
-        ' Settings are written on every close, after the restart prompt.
-        w_setting()
+    End Sub
 
+    Private Sub options_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
+        ' Every close path ends here, so the main window disabled by butoption_Click is usable again.
+        programm.Enabled = True
     End Sub
 
 End Class

@@ -15,6 +15,7 @@ Partial Class peditor
     End Sub
 
     'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -986,4 +987,46 @@ Partial Class peditor
     Friend WithEvents l3 As System.Windows.Forms.Label
     Friend WithEvents l2 As System.Windows.Forms.Label
     Friend WithEvents l1 As System.Windows.Forms.Label
+    Friend WithEvents computter As System.Windows.Forms.ComboBox
+    Friend WithEvents t1 As System.Windows.Forms.TextBox
+    Friend WithEvents t2 As System.Windows.Forms.TextBox
+    Friend WithEvents t3 As System.Windows.Forms.TextBox
+    Friend WithEvents t4 As System.Windows.Forms.TextBox
+    Friend WithEvents t5 As System.Windows.Forms.TextBox
+    Friend WithEvents t6 As System.Windows.Forms.TextBox
+    Friend WithEvents t7 As System.Windows.Forms.TextBox
+    Friend WithEvents t8 As System.Windows.Forms.TextBox
+    Friend WithEvents t9 As System.Windows.Forms.TextBox
+    Friend WithEvents t10 As System.Windows.Forms.TextBox
+    Friend WithEvents t11 As System.Windows.Forms.TextBox
+    Friend WithEvents t12 As System.Windows.Forms.TextBox
+    Friend WithEvents t13 As System.Windows.Forms.TextBox
+    Friend WithEvents t14 As System.Windows.Forms.TextBox
+    Friend WithEvents t15 As System.Windows.Forms.TextBox
+    Friend WithEvents t16 As System.Windows.Forms.TextBox
+    Friend WithEvents t17 As System.Windows.Forms.TextBox
+    Friend WithEvents t18 As System.Windows.Forms.TextBox
+    Friend WithEvents t19 As System.Windows.Forms.TextBox
+    Friend WithEvents t20 As System.Windows.Forms.TextBox
+    Friend WithEvents t21 As System.Windows.Forms.TextBox
+    Friend WithEvents t22 As System.Windows.Forms.TextBox
+    Friend WithEvents t23 As System.Windows.Forms.TextBox
+    Friend WithEvents t24 As System.Windows.Forms.TextBox
+    Friend WithEvents t25 As System.Windows.Forms.TextBox
+    Friend WithEvents t26 As System.Windows.Forms.TextBox
+    Friend WithEvents t27 As System.Windows.Forms.TextBox
+    Friend WithEvents t28 As System.Windows.Forms.TextBox
+    Friend WithEvents t29 As System.Windows.Forms.TextBox
+    Friend WithEvents t30 As System.Windows.Forms.TextBox
+    Friend WithEvents t31 As System.Windows.Forms.TextBox
+    Friend WithEvents t32 As System.Windows.Forms.TextBox
+    Friend WithEvents t33 As System.Windows.Forms.TextBox
+    Friend WithEvents t34 As System.Windows.Forms.TextBox
+    Friend WithEvents t35 As System.Windows.Forms.TextBox
+    Friend WithEvents t36 As System.Windows.Forms.TextBox
+    Friend WithEvents t37 As System.Windows.Forms.TextBox
+    Friend WithEvents t38 As System.Windows.Forms.TextBox
+    Friend WithEvents t39 As System.Windows.Forms.TextBox
+    Friend WithEvents t40 As System.Windows.Forms.TextBox
+    Friend WithEvents butclose As System.Windows.Forms.Button
 End Class
