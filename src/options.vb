@@ -3,6 +3,9 @@ Imports eshot.functions
 Public Class options
 
     Private Sub options_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Read set.ini again, as the putter editor does: the values loaded at start are stale once
+        ' this window has saved, and a second Close would write them back.
+        l_setting()
         l_lang_options()
     End Sub
 

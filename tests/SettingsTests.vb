@@ -24,6 +24,8 @@ Public Class SettingsTests
         Assert.True(Forms().programm.Enabled)
         Assert.Equal({"0", "1", "0", "1", "0", "0.3", "0.5", "3"},
                      {7, 10, 13, 16, 19, 22, 25, 28}.Select(Function(index) TestFolder.GetLine(Settings, index)))
+        ' Opened again, the window shows what it saved.
+        Assert.Equal("0.3", OpenSettings().txtadd.Text)
         functions.l_setting()
         Assert.Equal({0, 1, 0, 1, 0, 0.3, 0.5, 3},
                      {functions.lang, functions.top, functions.task, functions.upda, functions.wed, functions.add, functions.subt, functions.putter})
