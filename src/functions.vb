@@ -579,17 +579,16 @@ Public Class functions
         programm.butsize.Text = minsi
 
         ' Only exact 0 or 1 change the window; other values keep the designer setting.
-        ' The taskbar setting first: under Mono its change makes the window anew and drops TopMost.
-        If task = 0 Then
-            programm.ShowInTaskbar = 0
-        ElseIf task = 1 Then
-            programm.ShowInTaskbar = 1
-        End If
-
         If top = 0 Then
             programm.TopMost = 0
         ElseIf top = 1 Then
             programm.TopMost = 1
+        End If
+
+        If task = 0 Then
+            programm.ShowInTaskbar = 0
+        ElseIf task = 1 Then
+            programm.ShowInTaskbar = 1
         End If
 
         ' These heights must match the expanded heights tested in e_size.
