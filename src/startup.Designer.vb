@@ -32,7 +32,6 @@ Partial Class startup
         Me.Name = "startup"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Electronic-Shot"
         Me.ResumeLayout(False)
 
     End Sub
