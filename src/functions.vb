@@ -66,6 +66,7 @@ Public Class functions
                 Else
                     programm.Show()
                 End If
+                checkresp.Close()
             Catch ex As Exception
                 ' Any network or read failure falls through to here and still opens the main form.
                 MessageBox.Show(msgerrup, msgerruphe, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -177,7 +178,8 @@ Public Class functions
             programm.lblyard2.Text = Format(yard2, "0.0") & " %"
 
         Catch ex As Exception
-
+            ' Close the table also when a value fails to convert, or it stays locked.
+            If fs IsNot Nothing Then fs.Close()
         End Try
         Return True
     End Function
@@ -395,7 +397,7 @@ Public Class functions
             programm.lblbupw.Text = Format(pwb, "0.0") & " %"
 
         Catch ex As Exception
-
+            If fs IsNot Nothing Then fs.Close()
         End Try
         Return True
     End Function
@@ -426,15 +428,17 @@ Public Class functions
                 task = line(13) 'Show in taskbar
                 upda = line(16) 'Search for updates
                 wed = line(19) 'Show wedge results
-                add = line(22) 'Positiv gap
-                subt = line(25) 'Negativ gap
+                ' A gap saved empty or not numeric loads as 0, so the settings after it still load.
+                add = IIf(IsNumeric(line(22)), line(22), 0) 'Positiv gap
+                subt = IIf(IsNumeric(line(25)), line(25), 0) 'Negativ gap
                 putter = line(28) 'Selected Putter
             Next
 
             sr.Close()
 
         Catch ex As Exception
-
+            ' Close the file also when a value fails to convert, or the next save finds it locked.
+            If fs IsNot Nothing Then fs.Close()
         End Try
         Return True
     End Function
@@ -446,8 +450,8 @@ Public Class functions
         sw = New StreamWriter(fs)
 
         ' This layout must keep each value on the line index l_setting reads. CStr writes a
-        ' CheckState as its number, 0 or 1. The gap texts are written as typed and must be numeric
-        ' to load again.
+        ' CheckState as its number, 0 or 1. The gap texts are written as typed; l_setting loads
+        ' one that is not numeric as 0.
         sw.WriteLine("+--------------------------+" & vbCrLf & "|                          |" & vbCrLf & "|  Copyright by x.example  |" & _
                      vbCrLf & "|                          |" & vbCrLf & "+--------------------------+" & vbCrLf & vbCrLf & _
                      "Language" & vbCrLf & CStr(options.comlang.SelectedIndex) & vbCrLf & vbCrLf & "Show over all" & vbCrLf & CStr(options.boxtop.CheckState) & vbCrLf & vbCrLf & _
@@ -772,7 +776,7 @@ Public Class functions
             sw.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, weditor.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
         Return True
     End Function
@@ -942,7 +946,8 @@ Public Class functions
             sw.Close()
 
         Catch ex As Exception
-
+            ' Before a putter is chosen there is no table to save, and the editor shows none.
+            If putterdir <> "" Then MessageBox.Show(ex.Message, peditor.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
         Return True
     End Function

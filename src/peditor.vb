@@ -15,6 +15,7 @@ Public Class peditor
     End Sub
 
     Private Sub computter_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles computter.SelectedIndexChanged
+        w_putlist()
         l_putter_peditor()
         l_putlist()
     End Sub

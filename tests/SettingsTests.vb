@@ -29,6 +29,19 @@ Public Class SettingsTests
         functions.l_setting()
         Assert.Equal({0, 1, 0, 1, 0, 0.3, 0.5, 3},
                      {functions.lang, functions.top, functions.task, functions.upda, functions.wed, functions.add, functions.subt, functions.putter})
+        ' A gap saved empty loads as 0, and the settings after it still load.
+        Forms().options.txtadd.Text = ""
+        Forms().options.butclose.PerformClick()
+        OpenSettings().butclose.PerformClick()
+        Assert.Equal({0, 0.5, 3}, {functions.add, functions.subt, functions.putter})
+    End Sub
+
+    <Fact>
+    Public Sub SettingThatFailsToLoadLeavesTheFileWritable()
+        TestFolder.Use()
+        TestFolder.SetLine(Settings, 28, "")
+        OpenSettings().butclose.PerformClick()
+        Assert.Equal("0", TestFolder.GetLine(Settings, 28))
     End Sub
 
     <Fact>
