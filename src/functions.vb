@@ -54,6 +54,9 @@ Public Class functions
                 ' The whole response body must equal progid exactly, so a trailing newline on the
                 ' server counts as a new version.
                 If progid <> checkstreamread.ReadToEnd() Then
+                    ' The answer is read: release the connection before the prompt, as the download
+                    ' below may fail and go straight to the Catch.
+                    checkresp.Close()
                     rsp = MessageBox.Show(msgnewup, msgnewuphe, MessageBoxButtons.YesNo, MessageBoxIcon.None)
                     ' 6 and 7 are the numeric DialogResult values for Yes and No.
                     If rsp = 6 Then
@@ -64,9 +67,9 @@ Public Class functions
                         programm.Show()
                     End If
                 Else
+                    checkresp.Close()
                     programm.Show()
                 End If
-                checkresp.Close()
             Catch ex As Exception
                 ' Any network or read failure falls through to here and still opens the main form.
                 MessageBox.Show(msgerrup, msgerruphe, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
