@@ -58,12 +58,11 @@ Public Class functions
                     ' below may fail and go straight to the Catch.
                     checkresp.Close()
                     rsp = MessageBox.Show(msgnewup, msgnewuphe, MessageBoxButtons.YesNo, MessageBoxIcon.None)
-                    ' 6 and 7 are the numeric DialogResult values for Yes and No.
-                    If rsp = 6 Then
+                    If rsp = DialogResult.Yes Then
                         Process.Start("http://updates.example/")
                         ' On this path the main form is never shown.
                         startup.Close()
-                    ElseIf rsp = 7 Then
+                    ElseIf rsp = DialogResult.No Then
                         programm.Show()
                     End If
                 Else
@@ -651,10 +650,9 @@ Public Class functions
 #Region "Restart"
 
     Public Shared Function s_restart()
-        ' Yes is 6. Closing disposes the default instance, so the following Show builds a fresh
-        ' main form.
+        ' Closing disposes the default instance, so the following Show builds a fresh main form.
         rsp = MessageBox.Show(msgsavset, msgsavsethe, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If rsp = 6 Then
+        If rsp = DialogResult.Yes Then
             programm.Close()
             programm.Show()
         End If
