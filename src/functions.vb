@@ -200,55 +200,55 @@ Public Class functions
 
             ' Indices used: SW thresholds 5 to 23, AW 28 to 46, PW 51 to 69, every second index;
             ' add values 74, 76, 81, 83, 88, 90.
-            Dim wedversw As String() = New String(90) {}
+            Dim wedarray As String() = New String(90) {}
 
             ' All three lookups repeat on each pass; only the pass after the last line is read
             ' gives the result.
-            For i = 2 To wedversw.Length() - 1 'Calculate Distance and WedgeValue SW
-                wedversw(i) = sr.ReadLine()
+            For i = 2 To wedarray.Length() - 1 'Calculate Distance and WedgeValue SW
+                wedarray(i) = sr.ReadLine()
                 ' The first threshold at or above yard wins, so each wedge's ten thresholds must
                 ' ascend. Each band spans 10 percent. Equal neighbours make the later case
                 ' unreachable, so a band never has zero width.
                 Select Case yard
-                    Case Is <= wedversw(5)
-                        plengthsw = wedversw(5)
+                    Case Is <= wedarray(5)
+                        plengthsw = wedarray(5)
                         prestsw = 0
                         rawprestsw = 0
-                    Case Is <= wedversw(7)
-                        plengthsw = wedversw(7)
-                        prestsw = wedversw(5)
+                    Case Is <= wedarray(7)
+                        plengthsw = wedarray(7)
+                        prestsw = wedarray(5)
                         rawprestsw = 10
-                    Case Is <= wedversw(9)
-                        plengthsw = wedversw(9)
-                        prestsw = wedversw(7)
+                    Case Is <= wedarray(9)
+                        plengthsw = wedarray(9)
+                        prestsw = wedarray(7)
                         rawprestsw = 20
-                    Case Is <= wedversw(11)
-                        plengthsw = wedversw(11)
-                        prestsw = wedversw(9)
+                    Case Is <= wedarray(11)
+                        plengthsw = wedarray(11)
+                        prestsw = wedarray(9)
                         rawprestsw = 30
-                    Case Is <= wedversw(13)
-                        plengthsw = wedversw(13)
-                        prestsw = wedversw(11)
+                    Case Is <= wedarray(13)
+                        plengthsw = wedarray(13)
+                        prestsw = wedarray(11)
                         rawprestsw = 40
-                    Case Is <= wedversw(15)
-                        plengthsw = wedversw(15)
-                        prestsw = wedversw(13)
+                    Case Is <= wedarray(15)
+                        plengthsw = wedarray(15)
+                        prestsw = wedarray(13)
                         rawprestsw = 50
-                    Case Is <= wedversw(17)
-                        plengthsw = wedversw(17)
-                        prestsw = wedversw(15)
+                    Case Is <= wedarray(17)
+                        plengthsw = wedarray(17)
+                        prestsw = wedarray(15)
                         rawprestsw = 60
-                    Case Is <= wedversw(19)
-                        plengthsw = wedversw(19)
-                        prestsw = wedversw(17)
+                    Case Is <= wedarray(19)
+                        plengthsw = wedarray(19)
+                        prestsw = wedarray(17)
                         rawprestsw = 70
-                    Case Is <= wedversw(21)
-                        plengthsw = wedversw(21)
-                        prestsw = wedversw(19)
+                    Case Is <= wedarray(21)
+                        plengthsw = wedarray(21)
+                        prestsw = wedarray(19)
                         rawprestsw = 80
-                    Case Is <= wedversw(23)
-                        plengthsw = wedversw(23)
-                        prestsw = wedversw(21)
+                    Case Is <= wedarray(23)
+                        plengthsw = wedarray(23)
+                        prestsw = wedarray(21)
                         rawprestsw = 90
                     ' Past the tenth threshold the wedge is out of range and its value becomes 0.
                     Case Else
@@ -256,90 +256,90 @@ Public Class functions
                 End Select
 
                 Select Case yard '-----------------------------------------------------------------
-                    Case Is <= wedversw(28)
-                        plengthaw = wedversw(28)
+                    Case Is <= wedarray(28)
+                        plengthaw = wedarray(28)
                         prestaw = 0
                         rawprestaw = 0
-                    Case Is <= wedversw(30)
-                        plengthaw = wedversw(30)
-                        prestaw = wedversw(28)
+                    Case Is <= wedarray(30)
+                        plengthaw = wedarray(30)
+                        prestaw = wedarray(28)
                         rawprestaw = 10
-                    Case Is <= wedversw(32)
-                        plengthaw = wedversw(32)
-                        prestaw = wedversw(30)
+                    Case Is <= wedarray(32)
+                        plengthaw = wedarray(32)
+                        prestaw = wedarray(30)
                         rawprestaw = 20
-                    Case Is <= wedversw(34)
-                        plengthaw = wedversw(34)
-                        prestaw = wedversw(32)
+                    Case Is <= wedarray(34)
+                        plengthaw = wedarray(34)
+                        prestaw = wedarray(32)
                         rawprestaw = 30
-                    Case Is <= wedversw(36)
-                        plengthaw = wedversw(36)
-                        prestaw = wedversw(34)
+                    Case Is <= wedarray(36)
+                        plengthaw = wedarray(36)
+                        prestaw = wedarray(34)
                         rawprestaw = 40
-                    Case Is <= wedversw(38)
-                        plengthaw = wedversw(38)
-                        prestaw = wedversw(36)
+                    Case Is <= wedarray(38)
+                        plengthaw = wedarray(38)
+                        prestaw = wedarray(36)
                         rawprestaw = 50
-                    Case Is <= wedversw(40)
-                        plengthaw = wedversw(40)
-                        prestaw = wedversw(38)
+                    Case Is <= wedarray(40)
+                        plengthaw = wedarray(40)
+                        prestaw = wedarray(38)
                         rawprestaw = 60
-                    Case Is <= wedversw(42)
-                        plengthaw = wedversw(42)
-                        prestaw = wedversw(40)
+                    Case Is <= wedarray(42)
+                        plengthaw = wedarray(42)
+                        prestaw = wedarray(40)
                         rawprestaw = 70
-                    Case Is <= wedversw(44)
-                        plengthaw = wedversw(44)
-                        prestaw = wedversw(42)
+                    Case Is <= wedarray(44)
+                        plengthaw = wedarray(44)
+                        prestaw = wedarray(42)
                         rawprestaw = 80
-                    Case Is <= wedversw(46)
-                        plengthaw = wedversw(46)
-                        prestaw = wedversw(44)
+                    Case Is <= wedarray(46)
+                        plengthaw = wedarray(46)
+                        prestaw = wedarray(44)
                         rawprestaw = 90
                     Case Else
                         plengthaw = 0
                 End Select
 
                 Select Case yard '------------------------------------------------------------------
-                    Case Is <= wedversw(51)
-                        plengthpw = wedversw(51)
+                    Case Is <= wedarray(51)
+                        plengthpw = wedarray(51)
                         prestpw = 0
                         rawprestpw = 0
-                    Case Is <= wedversw(53)
-                        plengthpw = wedversw(53)
-                        prestpw = wedversw(51)
+                    Case Is <= wedarray(53)
+                        plengthpw = wedarray(53)
+                        prestpw = wedarray(51)
                         rawprestpw = 10
-                    Case Is <= wedversw(55)
-                        plengthpw = wedversw(55)
-                        prestpw = wedversw(53)
+                    Case Is <= wedarray(55)
+                        plengthpw = wedarray(55)
+                        prestpw = wedarray(53)
                         rawprestpw = 20
-                    Case Is <= wedversw(57)
-                        plengthpw = wedversw(57)
-                        prestpw = wedversw(55)
+                    Case Is <= wedarray(57)
+                        plengthpw = wedarray(57)
+                        prestpw = wedarray(55)
                         rawprestpw = 30
-                    Case Is <= wedversw(59)
-                        plengthpw = wedversw(59)
-                        prestpw = wedversw(57)
+                    Case Is <= wedarray(59)
+                        plengthpw = wedarray(59)
+                        prestpw = wedarray(57)
                         rawprestpw = 40
-                    Case Is <= wedversw(61)
-                        plengthpw = wedversw(61)
-                        prestpw = wedversw(59)
+                    Case Is <= wedarray(61)
+                        plengthpw = wedarray(61)
+                        prestpw = wedarray(59)
                         rawprestpw = 50
-                    Case Is <= wedversw(63)
-                        plengthpw = wedversw(63)
-                        prestpw = wedversw(61)
+                    Case Is <= wedarray(63)
+                        plengthpw = wedarray(63)
+                        prestpw = wedarray(61)
                         rawprestpw = 60
-                    Case Is <= wedversw(65)
-                        plengthpw = wedversw(65)
-                        prestpw = wedversw(63)
+                    Case Is <= wedarray(65)
+                        plengthpw = wedarray(65)
+                        prestpw = wedarray(63)
                         rawprestpw = 70
-                    Case Is <= wedversw(67)
-                        plengthpw = wedversw(67)
-                        prestpw = wedversw(65)
+                    Case Is <= wedarray(67)
+                        plengthpw = wedarray(67)
+                        prestpw = wedarray(65)
                         rawprestpw = 80
-                    Case Is <= wedversw(69)
-                        plengthpw = wedversw(69)
-                        prestpw = wedversw(67)
+                    Case Is <= wedarray(69)
+                        plengthpw = wedarray(69)
+                        prestpw = wedarray(67)
                         rawprestpw = 90
                     Case Else
                         plengthpw = 0
@@ -347,12 +347,12 @@ Public Class functions
 
                 ' The add values are converted to Integer, so decimals typed in the editor are
                 ' rounded.
-                adswr = wedversw(74) 'Adds calculation
-                adswb = wedversw(76)
-                adawr = wedversw(81)
-                adawb = wedversw(83)
-                adpwr = wedversw(88)
-                adpwb = wedversw(90)
+                adswr = wedarray(74) 'Adds calculation
+                adswb = wedarray(76)
+                adawr = wedarray(81)
+                adawb = wedarray(83)
+                adpwr = wedarray(88)
+                adpwb = wedarray(90)
 
                 ' A zero length marks out of range and also guards the division below.
                 If plengthsw = 0 Then 'Calculate WValue SW
