@@ -115,24 +115,25 @@ Public Class functions
             fs = New FileStream(putterdir, FileMode.Open)
             sr = New StreamReader(fs)
 
-            Dim par, rx As Double
-            Dim i, i1, rxi, ryi, ri1 As Integer
+            Dim uppervalue, lowervalue As Double
+            Dim i, upperyard, upperindex, negloweryard, lowerindex As Integer
             ' File line n lands at index n+1, so the value for k yards sits at index 2k+3, and 40
             ' yards at index 83.
             Dim putarray As String() = New String(84) {}
 
-            i1 = 0
-            rxi = 3
-            ryi = 1
-            ri1 = 1
+            upperyard = 0
+            upperindex = 3
+            negloweryard = 1
+            lowerindex = 1
 
-            ' Ends with i1 as the smallest whole number not below yard. For yard 12.3: i1 = 13,
-            ' rxi = 29 (13-yard row), ri1 = 27 (12-yard row), ryi = -12.
-            While Not (yard <= i1)
-                i1 = i1 + 1
-                rxi = rxi + 2
-                ryi = ryi - 1
-                ri1 = ri1 + 2
+            ' Ends with upperyard as the smallest whole number not below yard. For yard 12.3:
+            ' upperyard = 13, upperindex = 29 (13-yard row), lowerindex = 27 (12-yard row),
+            ' negloweryard = -12.
+            While Not (yard <= upperyard)
+                upperyard = upperyard + 1
+                upperindex = upperindex + 2
+                negloweryard = negloweryard - 1
+                lowerindex = lowerindex + 2
             End While
 
             ' The calculation runs on every pass; only the last pass, after all lines are read,
@@ -146,15 +147,15 @@ Public Class functions
                 ElseIf yard > 0 And yard <= 1 Then
                     ' Below one yard the 1-yard row is scaled from zero: a row value of 8 and yard
                     ' 0.5 give 4.0.
-                    par = putarray(rxi)
-                    yard1 = par / 1 * yard
+                    uppervalue = putarray(upperindex)
+                    yard1 = uppervalue / 1 * yard
                 ElseIf yard > 1 And yard <= 40 Then
-                    par = putarray(rxi)
-                    rx = putarray(ri1)
-                    ' Linear interpolation between the two whole-yard rows; ryi + yard is the
-                    ' fraction past i1 - 1. Rows 40 and 44 with yard 12.3 give (44 - 40) * 0.3 +
-                    ' 40 = 41.2.
-                    yard1 = (par - rx) * (ryi + yard) + rx
+                    uppervalue = putarray(upperindex)
+                    lowervalue = putarray(lowerindex)
+                    ' Linear interpolation between the two whole-yard rows; negloweryard + yard is
+                    ' the fraction past upperyard - 1. Rows 40 and 44 with yard 12.3 give (44 - 40)
+                    ' * 0.3 + 40 = 41.2.
+                    yard1 = (uppervalue - lowervalue) * (negloweryard + yard) + lowervalue
                 End If
             Next
 
