@@ -452,15 +452,15 @@ Public Class functions
         fs = New FileStream("bin/set.ini", FileMode.Create)
         sw = New StreamWriter(fs)
 
-        ' This layout must keep each value on the line index l_setting reads. CStr writes a
-        ' CheckState as its number, 0 or 1. The gap texts are written as typed; l_setting loads
-        ' one that is not numeric as 0.
+        ' This layout must keep each value on the line index l_setting reads. A CheckState is
+        ' written as its number, 0 or 1. The gap texts are written as typed; l_setting loads one
+        ' that is not numeric as 0.
         sw.WriteLine("+--------------------------+" & vbCrLf & "|                          |" & vbCrLf & "|  Copyright by x.example  |" & _
                      vbCrLf & "|                          |" & vbCrLf & "+--------------------------+" & vbCrLf & vbCrLf & _
-                     "Language" & vbCrLf & CStr(options.comlang.SelectedIndex) & vbCrLf & vbCrLf & "Show over all" & vbCrLf & CStr(options.boxtop.CheckState) & vbCrLf & vbCrLf & _
-                     "Show in taskbar" & vbCrLf & CStr(options.boxtask.CheckState) & vbCrLf & vbCrLf & "Search for updates" & vbCrLf & CStr(options.boxupdate.CheckState) & vbCrLf & vbCrLf & _
-                     "Show wedge results" & vbCrLf & CStr(options.boxwed.CheckState) & vbCrLf & vbCrLf & "Postitiv gap" & vbCrLf & options.txtadd.Text & vbCrLf & vbCrLf & _
-                     "Negativ gap" & vbCrLf & options.txtsubt.Text & vbCrLf & vbCrLf & "Selected Putter" & vbCrLf & CStr(options.computter.SelectedIndex))
+                     "Language" & vbCrLf & options.comlang.SelectedIndex & vbCrLf & vbCrLf & "Show over all" & vbCrLf & options.boxtop.CheckState & vbCrLf & vbCrLf & _
+                     "Show in taskbar" & vbCrLf & options.boxtask.CheckState & vbCrLf & vbCrLf & "Search for updates" & vbCrLf & options.boxupdate.CheckState & vbCrLf & vbCrLf & _
+                     "Show wedge results" & vbCrLf & options.boxwed.CheckState & vbCrLf & vbCrLf & "Postitiv gap" & vbCrLf & options.txtadd.Text & vbCrLf & vbCrLf & _
+                     "Negativ gap" & vbCrLf & options.txtsubt.Text & vbCrLf & vbCrLf & "Selected Putter" & vbCrLf & options.computter.SelectedIndex)
 
         sw.Close()
         Return True
